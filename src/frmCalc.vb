@@ -472,11 +472,12 @@ Friend Class frmCalc
 
     ''' <summary>
     ''' After a function consumes the operand, the display is reset to 0, and kans makes the next
-    ''' digit start fresh.
+    ''' digit start fresh. tugi is cleared, as the operand is now in txtExpression.
     ''' </summary>
     Private Sub kans2()
         lblResult.Text = 0
         kans = True
+        tugi = False
     End Sub
 
     Private Sub _kansu_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_0.Click
@@ -486,7 +487,7 @@ Friend Class frmCalc
         If lblResult.Text = "0" Then
             txtExpression.Text = txtExpression.Text + "log("
         Else
-            txtExpression.Text = txtExpression.Text + "log(" + lblResult.Text + ")"
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "log(" + lblResult.Text + ")"
         End If
         kans2()
     End Sub
@@ -504,7 +505,7 @@ Friend Class frmCalc
         If lblResult.Text = "0" Then
             txtExpression.Text = txtExpression.Text + "asin("
         Else
-            txtExpression.Text = txtExpression.Text + "asin(" + lblResult.Text + ")"
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "asin(" + lblResult.Text + ")"
         End If
         kans2()
     End Sub
@@ -514,7 +515,7 @@ Friend Class frmCalc
         If lblResult.Text = "0" Then
             txtExpression.Text = txtExpression.Text + "sin("
         Else
-            txtExpression.Text = txtExpression.Text + "sin(" + lblResult.Text + ")"
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "sin(" + lblResult.Text + ")"
         End If
         kans2()
     End Sub
@@ -524,7 +525,7 @@ Friend Class frmCalc
         If lblResult.Text = "0" Then
             txtExpression.Text = txtExpression.Text + "acos("
         Else
-            txtExpression.Text = txtExpression.Text + "acos(" + lblResult.Text + ")"
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "acos(" + lblResult.Text + ")"
         End If
         kans2()
     End Sub
@@ -534,8 +535,7 @@ Friend Class frmCalc
 		If lblResult.Text = "0" Then
 			txtExpression.Text = txtExpression.Text & "cos("
 		Else
-			' From cos onwards, the function buttons also write the pending operator from lblCalc
-			' ahead of the function.
+			' The function buttons write the pending operator from lblCalc ahead of the function.
 			txtExpression.Text = txtExpression.Text & lblCalc.Text & "cos(" & lblResult.Text & ")"
 		End If
 		kans2()
@@ -575,10 +575,10 @@ Friend Class frmCalc
     Private Sub _kansu_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_9.Click
 
         If lblResult.Text = "0" Then
-            ' The root index is taken as typed in TB2 and written straight after "^1/".
-            txtExpression.Text = txtExpression.Text + "^1/" + TB2.Text
+            ' The root index is taken as typed in TB2 and written as the power "^(1/n)".
+            txtExpression.Text = txtExpression.Text + "^(1/" + TB2.Text + ")"
         Else
-            txtExpression.Text = txtExpression.Text + lblCalc.Text + lblResult.Text + "^1/" + TB2.Text
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + lblResult.Text + "^(1/" + TB2.Text + ")"
         End If
         kans2()
     End Sub
@@ -605,7 +605,10 @@ Friend Class frmCalc
     End Sub
 
     Private Sub _kansu_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_12.Click
-        txtExpression.Text = txtExpression.Text + "("
+        ' Like a digit, "(" applies the queued resets, then writes the pending operator before it.
+        Num()
+        txtExpression.Text = txtExpression.Text + lblCalc.Text + "("
+        lblCalc.Text = ""
         kans = True
     End Sub
 
@@ -618,6 +621,8 @@ Friend Class frmCalc
 		KCB = txtExpression.Text.Replace("(", "").Length
 		KCB2 = txtExpression.Text.Replace(")", "").Length
 		If KCB < KCB2 Then
+			' The pending operator and operand are written before the bracket closes.
+			If tugi Then txtExpression.Text = txtExpression.Text & lblCalc.Text & lblResult.Text : tugi = False
 			txtExpression.Text = txtExpression.Text + ")"
 		End If
 		kans = True

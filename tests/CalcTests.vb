@@ -41,6 +41,45 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub KeysPressTheirButtons()
+        For Each key As Keys In {Keys.D1, Keys.Oemplus, Keys.NumPad2, Keys.OemSemicolon, Keys.OemOpenBrackets, Keys.D3, Keys.OemCloseBrackets, Keys.Enter}
+            Assert.True(PressKey(calc, key))
+        Next
+        Assert.Equal("1+2*(3)", calc.txtExpression.Text)
+        Assert.Equal("7", calc.lblResult.Text)
+        PressKey(calc, Keys.D1)
+        PressKey(calc, Keys.S Or Keys.Shift)
+        Assert.Equal("asin(1)", calc.txtExpression.Text)
+        PressKey(calc, Keys.Delete)
+        Assert.Equal("", calc.txtExpression.Text)
+        Assert.False(PressKey(calc, Keys.A))
+    End Sub
+
+    <Theory>
+    <InlineData("4 √ =", "sqrt(4)", "2")>
+    <InlineData("5 x² =", "5^2", "25")>
+    <InlineData("2 x^y =", "2^3", "8")>
+    <InlineData("PI sin =", "sin(PI)", "0")>
+    <InlineData("8 y√x =", "8^(1/3)", "2")>
+    <InlineData("2 + 1 0 0 log =", "2+log(100)", "4")>
+    Public Sub FunctionButtonsWriteTheOperandOnce(ByVal pressed As String, ByVal expression As String, ByVal value As String)
+        Press(calc, pressed)
+        Assert.Equal(expression, calc.txtExpression.Text)
+        Assert.Equal(value, calc.lblResult.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("( 1 + 2 ) * 3 =", "(1+2)*3", "9")>
+    <InlineData("2 * ( 3 + 4 ) =", "2*(3+4)", "14")>
+    <InlineData("1 + 2 = ( 3 + 4 ) =", "(3+4)", "7")>
+    <InlineData("1 ) + 2 =", "1+2", "3")>
+    Public Sub BracketsCloseAfterThePendingOperand(ByVal pressed As String, ByVal expression As String, ByVal value As String)
+        Press(calc, pressed)
+        Assert.Equal(expression, calc.txtExpression.Text)
+        Assert.Equal(value, calc.lblResult.Text)
+    End Sub
+
+    <Fact>
     Public Sub SignNegatesTheLastResultAndBack()
         Press(calc, "1 + 2 = +/-")
         Assert.Equal("-3", calc.lblResult.Text)
