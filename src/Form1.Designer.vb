@@ -105,6 +105,7 @@ Partial Class Form1
         '
         'DGV2
         '
+        Me.DGV2.AllowUserToAddRows = False
         Me.DGV2.AllowUserToDeleteRows = False
         Me.DGV2.AllowUserToResizeRows = False
         Me.DGV2.AutoGenerateColumns = False

@@ -6,8 +6,11 @@ Public Class Form1
         '初期古値
         T1TA.Fill(DataSet.Table1)
         If System.IO.File.Exists(path) Then
-            ' Read after Fill, so the saved file loads on top of the adapter's rows.
-            DataSet.ReadXml(path, System.Data.XmlReadMode.ReadSchema)
+            ' Merged after Fill, so the saved file loads on top of the adapter's rows: a row of the
+            ' file replaces the row with the same No.
+            Dim saved As New DataSet1
+            saved.ReadXml(path, System.Data.XmlReadMode.ReadSchema)
+            DataSet.Merge(saved)
         End If
         DGV2.Columns.Item(0).Visible = False
     End Sub
@@ -80,6 +83,10 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim No As Integer = DGV2.RowCount
+        ' After a delete, the row count can be a No that a remaining row still holds.
+        Do Until DataSet.Table1.FindByNo(Str(No)) Is Nothing
+            No += 1
+        Loop
         ' Str adds a leading space to non-negative numbers, so No is stored as " 3", not "3".
         DataSet.Table1.Rows.Add(Str(No), _
                                 Na1.Text, _
@@ -120,7 +127,7 @@ Public Class Form1
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim r As Integer = DGV2.CurrentCell.RowIndex
         If r < 0 Then Exit Sub
-        DGV2.Rows.RemoveAt(r)
+        Table1BindingSource1.RemoveAt(r)
         DataSet.WriteXml(path, System.Data.XmlWriteMode.WriteSchema)
 
     End Sub
@@ -152,7 +159,9 @@ Public Class Form1
 
     Private Sub TP3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TP3.Click
         If System.IO.File.Exists(path) Then
-            DataSet.ReadXml(path, System.Data.XmlReadMode.ReadSchema)
+            Dim saved As New DataSet1
+            saved.ReadXml(path, System.Data.XmlReadMode.ReadSchema)
+            DataSet.Merge(saved)
         End If
     End Sub
 

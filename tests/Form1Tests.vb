@@ -60,6 +60,15 @@ Public Class Form1Tests
     End Function
 
     <Fact>
+    Public Sub LoadListsTheDatabaseRows()
+        AddToDatabase(" 0", "円の面積")
+        AddToDatabase(" 1", "台形")
+        Open()
+        Assert.Equal(2, form.DGV2.RowCount)
+        Assert.Equal("台形", form.DGV2(1, 1).Value)
+    End Sub
+
+    <Fact>
     Public Sub FillClearsTheTableFirstOnlyWhenAsked()
         AddToDatabase(" 0", "a")
         AddToDatabase(" 1", "b")
@@ -75,6 +84,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SavedFileLoadsOnTopOfTheDatabaseAndReloadsOnePerNo()
+        Open()
+        Register("changed", "a + b")
+        AddToDatabase(" 0", "original")
+        AddToDatabase(" 5", "kept")
+        Open()
+        Assert.Equal(" 0=changed, 5=kept", Names(form.DataSet.Table1))
+        Register("added", "a + b")
+        Raise(form.TP3, "OnClick", EventArgs.Empty)
+        Assert.Equal(" 0=changed, 5=kept, 2=added", Names(form.DataSet.Table1))
+    End Sub
+
+    <Fact>
     Public Sub RegisterNeedsNameAndFormula()
         Open()
         form.Na1.Text = "a"
@@ -83,6 +105,39 @@ Public Class Form1Tests
         Assert.True(form.Button1.Enabled)
         form.Na1.Text = ""
         Assert.False(form.Button1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterDeleteAndRegisterKeepDistinctNumbers()
+        Open()
+        Register("first", "1 + 2")
+        Register("second", "3 + 4")
+        ClickRow(0)
+        form.Button4.PerformClick()
+        Register("third", "5 + 6")
+        Assert.Equal(" 1=second, 2=third", Names(form.DataSet.Table1))
+        Assert.Equal(" 1=second, 2=third", SavedNames())
+        form.Button2.PerformClick()
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SelectingARowSplitsTheFormulaAndEqualsEvaluatesIt()
+        Open()
+        Register("和", "a + b", "足し算")
+        ClickRow(0)
+        Assert.Equal("和", form.TB1.Text)
+        Assert.Equal("a + b", form.TB2.Text)
+        Assert.Equal("足し算", form.TB3.Text)
+        Assert.Equal({"変数", "定数", "変数"}, form.DGV1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name))
+        Assert.False(form.DGV1(0, 0).ReadOnly)
+        Assert.True(form.DGV1(1, 0).ReadOnly)
+        form.DGV1(0, 0).Value = "2"
+        form.DGV1(2, 0).Value = "5"
+        form.TabControl1.SelectedTab = form.TP2
+        form.Button3.PerformClick()
+        Assert.Equal("2+5=", form.Kekkasiki.Text)
+        Assert.Equal("7", form.kekka.Text)
     End Sub
 
 End Class
