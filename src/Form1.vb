@@ -72,6 +72,8 @@ Public Class Form1
             End If
             a += 1
         End While
+        ' Mono doesn't apply AutoSizeColumnsMode.AllCells to rows added in code, so size them here.
+        DGV1.AutoResizeColumns()
     End Sub
 
     '後からそのアプリケーションのパス取得メソッドできた

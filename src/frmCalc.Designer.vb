@@ -255,6 +255,9 @@ Partial Class frmCalc
 		'
 		'StatusStrip1
 		'
+		' Mono sizes an empty, auto-sized StatusStrip to a height of 0 and leaves the keypad buttons
+		' added before it under GroupBox2, so it keeps its designed size.
+		Me.StatusStrip1.AutoSize = False
 		Me.StatusStrip1.Location = New System.Drawing.Point(0, 244)
 		Me.StatusStrip1.Name = "StatusStrip1"
 		Me.StatusStrip1.Size = New System.Drawing.Size(377, 22)

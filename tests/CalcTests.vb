@@ -15,6 +15,8 @@ Public Class CalcTests
     Public Sub StartsAtZeroAndKeepsTheExpressionOneOperandBehind()
         Assert.Equal("0", calc.lblResult.Text)
         Assert.True(calc.MainMenuStrip.Visible)
+        ' An empty StatusStrip of height 0 leaves keypad buttons under GroupBox2 under Mono.
+        Assert.NotEqual(0, calc.StatusStrip1.Height)
         Press(calc, "1 + 2")
         Assert.Equal("2", calc.lblResult.Text)
         Assert.Equal("1", calc.txtExpression.Text)

@@ -130,6 +130,7 @@ Public Class Form1Tests
         Assert.Equal("a + b", form.TB2.Text)
         Assert.Equal("足し算", form.TB3.Text)
         Assert.Equal({"変数", "定数", "変数"}, form.DGV1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name))
+        Assert.All(form.DGV1.Columns.Cast(Of DataGridViewColumn), Sub(c) Assert.True(c.Width >= TextRenderer.MeasureText(c.HeaderText, form.DGV1.Font).Width))
         Assert.False(form.DGV1(0, 0).ReadOnly)
         Assert.True(form.DGV1(1, 0).ReadOnly)
         form.DGV1(0, 0).Value = "2"
