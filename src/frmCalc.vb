@@ -192,7 +192,7 @@ Friend Class frmCalc
 				Me._cmdNum_10.PerformClick()
 				Return True
 
-			Case Keys.Oemplus
+			Case Keys.Add, Keys.Oemplus
 				' + を入力
 				Me._cmdCalc_0.PerformClick()
 				Return True
@@ -482,10 +482,10 @@ Friend Class frmCalc
 
     Private Sub _kansu_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_0.Click
 
-        ' When the display is "0", only the opening "log(" is written and the user closes it.
+        ' When the display is "0", the pending operator and "log(" are written and the user closes it.
         ' Otherwise the shown operand is wrapped whole.
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "log("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "log(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "log(" + lblResult.Text + ")"
         End If
@@ -503,7 +503,7 @@ Friend Class frmCalc
     Private Sub _kansu_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_2.Click
 
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "asin("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "asin(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "asin(" + lblResult.Text + ")"
         End If
@@ -513,7 +513,7 @@ Friend Class frmCalc
     Private Sub _kansu_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_3.Click
 
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "sin("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "sin(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "sin(" + lblResult.Text + ")"
         End If
@@ -523,7 +523,7 @@ Friend Class frmCalc
     Private Sub _kansu_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_4.Click
 
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "acos("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "acos(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "acos(" + lblResult.Text + ")"
         End If
@@ -533,7 +533,7 @@ Friend Class frmCalc
     Private Sub _kansu_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_5.Click
 
 		If lblResult.Text = "0" Then
-			txtExpression.Text = txtExpression.Text & "cos("
+			txtExpression.Text = txtExpression.Text & lblCalc.Text & "cos(" : lblCalc.Text = ""
 		Else
 			' The function buttons write the pending operator from lblCalc ahead of the function.
 			txtExpression.Text = txtExpression.Text & lblCalc.Text & "cos(" & lblResult.Text & ")"
@@ -545,7 +545,7 @@ Friend Class frmCalc
     Private Sub _kansu_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_6.Click
 
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "atan("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "atan(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "atan(" + lblResult.Text + ")"
         End If
@@ -555,7 +555,7 @@ Friend Class frmCalc
     Private Sub _kansu_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_7.Click
 
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "tan("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "tan(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "tan(" + lblResult.Text + ")"
         End If
@@ -565,7 +565,7 @@ Friend Class frmCalc
     Private Sub _kansu_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _kansu_8.Click
 
         If lblResult.Text = "0" Then
-            txtExpression.Text = txtExpression.Text + "sqrt("
+            txtExpression.Text = txtExpression.Text + lblCalc.Text + "sqrt(" : lblCalc.Text = ""
         Else
             txtExpression.Text = txtExpression.Text + lblCalc.Text + "sqrt(" + lblResult.Text + ")"
         End If

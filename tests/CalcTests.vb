@@ -44,11 +44,11 @@ Public Class CalcTests
 
     <Fact>
     Public Sub KeysPressTheirButtons()
-        For Each key As Keys In {Keys.D1, Keys.Oemplus, Keys.NumPad2, Keys.OemSemicolon, Keys.OemOpenBrackets, Keys.D3, Keys.OemCloseBrackets, Keys.Enter}
+        For Each key As Keys In {Keys.D1, Keys.Oemplus, Keys.NumPad2, Keys.OemSemicolon, Keys.OemOpenBrackets, Keys.D3, Keys.Add, Keys.NumPad4, Keys.OemCloseBrackets, Keys.Enter}
             Assert.True(PressKey(calc, key))
         Next
-        Assert.Equal("1+2*(3)", calc.txtExpression.Text)
-        Assert.Equal("7", calc.lblResult.Text)
+        Assert.Equal("1+2*(3+4)", calc.txtExpression.Text)
+        Assert.Equal("15", calc.lblResult.Text)
         PressKey(calc, Keys.D1)
         PressKey(calc, Keys.S Or Keys.Shift)
         Assert.Equal("asin(1)", calc.txtExpression.Text)
@@ -64,6 +64,8 @@ Public Class CalcTests
     <InlineData("PI sin =", "sin(PI)", "0")>
     <InlineData("8 y√x =", "8^(1/3)", "2")>
     <InlineData("2 + 1 0 0 log =", "2+log(100)", "4")>
+    <InlineData("3 √ * cos 0 ) =", "sqrt(3)*cos(0)", "1.73205080756888")>
+    <InlineData("2 * ( cos 0 ) ) =", "2*(cos(0))", "2")>
     Public Sub FunctionButtonsWriteTheOperandOnce(ByVal pressed As String, ByVal expression As String, ByVal value As String)
         Press(calc, pressed)
         Assert.Equal(expression, calc.txtExpression.Text)
