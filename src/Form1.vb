@@ -5,13 +5,9 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '初期古値
         T1TA.Fill(DataSet.Table1)
-        If System.IO.File.Exists(path) Then
-            ' Merged after Fill, so the saved file loads on top of the adapter's rows: a row of the
-            ' file replaces the row with the same No.
-            Dim saved As New DataSet1
-            saved.ReadXml(path, System.Data.XmlReadMode.ReadSchema)
-            DataSet.Merge(saved)
-        End If
+        ' Merged after Fill, so the saved file loads on top of the adapter's rows: a row of the
+        ' file replaces the row with the same No.
+        MergeSaved()
         DGV2.Columns.Item(0).Visible = False
     End Sub
 
@@ -160,6 +156,13 @@ Public Class Form1
     End Sub
 
     Private Sub TP3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TP3.Click
+        MergeSaved()
+    End Sub
+
+    ''' <summary>
+    ''' Reads kousiki.xml, where it exists, and merges it into DataSet by No.
+    ''' </summary>
+    Private Sub MergeSaved()
         If System.IO.File.Exists(path) Then
             Dim saved As New DataSet1
             saved.ReadXml(path, System.Data.XmlReadMode.ReadSchema)
