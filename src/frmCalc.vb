@@ -106,10 +106,11 @@ Friend Class frmCalc
 		
 		' WCalc = -1 makes Num reset lblResult on the next digit, so a new operand starts instead
 		' of extending the shown one. WP is cleared so that operand may take its own decimal
-		' point.
+		' point. IO is cleared as the expression is no longer one that the sign toggle wrapped.
 		WP = False
 		tugi = False
 		WCalc = -1
+		IO = 0
 	End Sub
 	
 	' ---------------------------------------------------------------------------------
@@ -123,6 +124,7 @@ Friend Class frmCalc
 		WCalc = 0
 		PI = False
 		WP = False
+		IO = 0
 	End Sub
 	
 	' ---------------------------------------------------------------------------------
@@ -145,6 +147,8 @@ Friend Class frmCalc
 
 	' キー入力
 	Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+		' The exponent and root index boxes take their own keys while they have the focus.
+		If ActiveControl Is TB1 OrElse ActiveControl Is TB2 Then Return MyBase.ProcessCmdKey(msg, keyData)
 		Select Case keyData
 			Case Keys.NumPad0, Keys.D0
 				' 0 を入力
@@ -298,6 +302,7 @@ Friend Class frmCalc
                     If lblResult.Text = "" Then
                         lblResult.Text = "0"
                     End If
+                    If Not lblResult.Text.Contains(".") Then WP = False
 		End Select
 
 		' Unmatched keys, such as menu accelerators, keep their default handling.
@@ -311,8 +316,8 @@ Friend Class frmCalc
 
     Private Sub cmdHanten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHanten.Click
         ' IO is text that toggles between "0" and "1". The first press negates WNumber and wraps
-        ' the expression, so "1+2" becomes "-(1+2)". The second press removes the first two
-        ' characters and the last one, whatever they are at that time.
+        ' the expression, so "1+2" becomes "-(1+2)". The second press removes that wrapping. C, an
+        ' operator and a new expression clear IO, so it is only removed while it is still in place.
         Dim Hant As String = IO
         Select Case Hant
             Case 0
@@ -340,10 +345,12 @@ Friend Class frmCalc
         If lblCalc.Text = "=" Then
             txtExpression.Text = ""
             lblCalc.Text = ""
+            IO = 0
         End If
         If kans = True Then
             kans = False
             lblResult.Text = "0"
+            WP = False
         End If
         If WCalc = -1 Then
             lblResult.Text = "0"
@@ -352,6 +359,7 @@ Friend Class frmCalc
         If PI Then
             lblResult.Text = "0"
             PI = False
+            WP = False
         End If
     End Sub
 
@@ -457,7 +465,8 @@ Friend Class frmCalc
 
     Private Sub _cmdNum_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cmdNum_10.Click
         Num()
-        ' Only one decimal point per operand; WP is cleared by the operator buttons and by C.
+        ' Only one decimal point per operand; WP is cleared by the operator buttons, by C, when Num
+        ' resets the display after a function, bracket or PI, and when Backspace removes the point.
         If WP = False Then
             If lblResult.Text = "0" Then
                 lblResult.Text = "0."

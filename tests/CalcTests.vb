@@ -40,6 +40,11 @@ Public Class CalcTests
         Assert.Equal("0", calc.lblResult.Text)
         Press(calc, "C 1 . 5 * 2 . 5 =")
         Assert.Equal("3.75", calc.lblResult.Text)
+        ' A function or PI that resets the display frees the point for the next operand.
+        Press(calc, "C 1 . 5 sin . 5")
+        Assert.Equal("0.5", calc.lblResult.Text)
+        Press(calc, "C 1 . PI . 5")
+        Assert.Equal("0.5", calc.lblResult.Text)
     End Sub
 
     <Fact>
@@ -55,6 +60,10 @@ Public Class CalcTests
         PressKey(calc, Keys.Delete)
         Assert.Equal("", calc.txtExpression.Text)
         Assert.False(PressKey(calc, Keys.A))
+        ' The exponent box takes the digit typed into it.
+        calc.ActiveControl = calc.TB1
+        Assert.False(PressKey(calc, Keys.D2))
+        Assert.Equal("0", calc.lblResult.Text)
     End Sub
 
     <Theory>
@@ -91,6 +100,14 @@ Public Class CalcTests
         Press(calc, "+/-")
         Assert.Equal("3", calc.lblResult.Text)
         Assert.Equal("1+2", calc.txtExpression.Text)
+        ' After C, a new expression or an operator there is no wrapping left to remove.
+        Press(calc, "+/- C +/-")
+        Assert.Equal("-()", calc.txtExpression.Text)
+        Press(calc, "C 1 + 2 = +/- 5 +/-")
+        Assert.Equal("-()", calc.txtExpression.Text)
+        Press(calc, "C 4 * 2 = +/- * 2 = +/-")
+        Assert.Equal("-(-(4*2)*2)", calc.txtExpression.Text)
+        Assert.Equal("16", calc.lblResult.Text)
     End Sub
 
     <Fact>
