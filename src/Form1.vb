@@ -123,6 +123,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If DGV2.CurrentCell Is Nothing Then Exit Sub
         Dim r As Integer = DGV2.CurrentCell.RowIndex
         If r < 0 Then Exit Sub
         Table1BindingSource1.RemoveAt(r)
@@ -137,17 +138,17 @@ Public Class Form1
         Dim rc As Integer = DGV2.CurrentRow.Index
         Dim rn As Integer = DGV2.Rows.Count
         If rc >= 0 Then
-            If DGV2.Item(1, rc).Value = "" Then
+            If DGV2.Item(1, rc).Value.ToString = "" Then
             Else
                 TB1.Text = DGV2.Item(1, rc).Value.ToString
             End If
-            If DGV2.Item(2, rc).Value = "" Then
+            If DGV2.Item(2, rc).Value.ToString = "" Then
             Else
                 ' Setting TB2 fires TB2_TextChanged, which rebuilds DGV1. An empty cell leaves the
                 ' previous text.
                 TB2.Text = DGV2.Item(2, rc).Value.ToString
             End If
-            If DGV2.Item(4, rc).Value = "" Then
+            If DGV2.Item(4, rc).Value.ToString = "" Then
             Else
                 TB3.Text = DGV2.Item(4, rc).Value.ToString
             End If

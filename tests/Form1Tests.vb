@@ -20,12 +20,13 @@ Public Class Form1Tests
         File.Delete(xml)
     End Sub
 
-    Private Sub AddToDatabase(ByVal no As String, ByVal name As String)
+    Private Sub AddToDatabase(ByVal no As String, ByVal name As String, Optional ByVal formula As Object = "a + b")
         Using connection As New SqliteConnection("Data Source=" & db)
             connection.Open()
-            Using command As New SqliteCommand("INSERT INTO Table1 (No, 名称, 計算式) VALUES (@no, @name, 'a + b')", connection)
+            Using command As New SqliteCommand("INSERT INTO Table1 (No, 名称, 計算式) VALUES (@no, @name, @formula)", connection)
                 command.Parameters.AddWithValue("@no", no)
                 command.Parameters.AddWithValue("@name", name)
+                command.Parameters.AddWithValue("@formula", formula)
                 command.ExecuteNonQuery()
             End Using
         End Using
@@ -62,10 +63,14 @@ Public Class Form1Tests
     <Fact>
     Public Sub LoadListsTheDatabaseRows()
         AddToDatabase(" 0", "円の面積")
-        AddToDatabase(" 1", "台形")
+        AddToDatabase(" 1", "台形", DBNull.Value)
         Open()
         Assert.Equal(2, form.DGV2.RowCount)
         Assert.Equal("台形", form.DGV2(1, 1).Value)
+        ' A null formula leaves TB2 as it was.
+        ClickRow(1)
+        Assert.Equal("台形", form.TB1.Text)
+        Assert.Equal("", form.TB2.Text)
     End Sub
 
     <Fact>
@@ -110,6 +115,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub RegisterDeleteAndRegisterKeepDistinctNumbers()
         Open()
+        ' With no rows there is no current cell, and there is nothing to delete.
+        form.Button4.PerformClick()
         Register("first", "1 + 2")
         Register("second", "3 + 4")
         ClickRow(0)
