@@ -104,6 +104,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' DGV1 has no cells to read until a formula is chosen.
+        If DGV1.RowCount = 0 Then Exit Sub
         Dim sb() As String = Nothing
         sb = TB2.Text.Split(CChar(" "))
         Dim mSt As String = sb.Length.ToString

@@ -131,6 +131,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub SelectingARowSplitsTheFormulaAndEqualsEvaluatesIt()
         Open()
+        ' ＝ before a formula is chosen has nothing to calculate.
+        form.TabControl1.SelectedTab = form.TP2
+        form.Button3.PerformClick()
+        Assert.Equal("", form.kekka.Text)
         Register("和", "a + b", "足し算")
         ClickRow(0)
         Assert.Equal("和", form.TB1.Text)
@@ -142,7 +146,6 @@ Public Class Form1Tests
         Assert.True(form.DGV1(1, 0).ReadOnly)
         form.DGV1(0, 0).Value = "2"
         form.DGV1(2, 0).Value = "5"
-        form.TabControl1.SelectedTab = form.TP2
         form.Button3.PerformClick()
         Assert.Equal("2+5=", form.Kekkasiki.Text)
         Assert.Equal("7", form.kekka.Text)
