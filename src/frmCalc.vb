@@ -31,7 +31,7 @@ Friend Class frmCalc
 	Public tugi As Boolean
 	Public Ci As Integer
 	'+- IO
-	Public IO As String = 0
+	Public IO As Integer = 0
 	
 	' ---------------------------------------------------------------------------------
 	' ### 【 四則演算のクリックイベント 】
@@ -293,11 +293,11 @@ Friend Class frmCalc
             ' MyBase.ProcessCmdKey after the last character is removed. An emptied display is
             ' reset to "0".
             Case Keys.Back    ' BackSpace
-                    Dim KCL As String = lblResult.Text.Length
+                    Dim KCL As Integer = lblResult.Text.Length
                     If KCL = 0 Then
-                        lblResult.Text = 0
+                        lblResult.Text = "0"
                     Else
-                        lblResult.Text = lblResult.Text.Remove(CDbl(KCL) - 1, 1)
+                        lblResult.Text = lblResult.Text.Remove(KCL - 1, 1)
                     End If
                     If lblResult.Text = "" Then
                         lblResult.Text = "0"
@@ -315,11 +315,10 @@ Friend Class frmCalc
 	End Sub
 
     Private Sub cmdHanten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHanten.Click
-        ' IO is text that toggles between "0" and "1". The first press negates WNumber and wraps
+        ' IO toggles between 0 and 1. The first press negates WNumber and wraps
         ' the expression, so "1+2" becomes "-(1+2)". The second press removes that wrapping. C, an
         ' operator and a new expression clear IO, so it is only removed while it is still in place.
-        Dim Hant As String = IO
-        Select Case Hant
+        Select Case IO
             Case 0
                 WNumber = WNumber * -1
                 lblResult.Text = Microsoft.VisualBasic.Left(Math.Round(WNumber, 15), 32)
@@ -484,7 +483,7 @@ Friend Class frmCalc
     ''' digit start fresh. tugi is cleared, as the operand is now in txtExpression.
     ''' </summary>
     Private Sub kans2()
-        lblResult.Text = 0
+        lblResult.Text = "0"
         kans = True
         tugi = False
     End Sub
