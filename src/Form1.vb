@@ -43,9 +43,9 @@ Public Class Form1
         ' Splits the formula on single spaces, so each token gets its own column in the one-row
         ' grid.
         sb = TB2.Text.Split(CChar(" "))
-        Dim mSt As String = sb.Length.ToString
+        Dim mSt As Integer = sb.Length
         DGV1.Columns.Clear()
-        DGV1.ColumnCount = CInt(mSt)
+        DGV1.ColumnCount = mSt
         DGV1.Rows.Add(sb)
         Dim a As Integer = 0
         If TB2.Text.Contains(" ") Then
@@ -57,7 +57,7 @@ Public Class Form1
         End If
         ' Columns alternate 変数 (editable) and 定数 (read-only). For "a + b" that is a, + and b with
         ' only + locked. A leading space makes the first token empty and starts on 定数.
-        While CDbl(mSt) > a
+        While mSt > a
             If dkt = False Then
                 DGV1.Columns.Item(a).Name = "変数"
                 dkt = True
@@ -108,10 +108,10 @@ Public Class Form1
         If DGV1.RowCount = 0 Then Exit Sub
         Dim sb() As String = Nothing
         sb = TB2.Text.Split(CChar(" "))
-        Dim mSt As String = sb.Length.ToString
+        Dim mSt As Integer = sb.Length
         Dim a As Integer = 0
         Dim sanchi As String = ""
-        While CDbl(mSt) > a
+        While mSt > a
             ' Cells are joined in column order with no separator, so the edited grid must still
             ' read as one expression.
             sanchi &= DGV1.Item(a, 0).Value.ToString
@@ -138,7 +138,6 @@ Public Class Form1
             Exit Sub
         End If
         Dim rc As Integer = DGV2.CurrentRow.Index
-        Dim rn As Integer = DGV2.Rows.Count
         If rc >= 0 Then
             If DGV2.Item(1, rc).Value.ToString = "" Then
             Else
